@@ -1,0 +1,3 @@
+Public Class FrmPrikazSifrarnik
+
+End Class

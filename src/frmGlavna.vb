@@ -1,0 +1,66 @@
+Imports System.Net
+Imports System.IO
+Public Class frmGlavna
+
+    Private Sub frmGlavna_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        MDVerzija.Text = "WelnoZo v." & My.Settings.ProgramVerzija
+        Vreme.Start()
+        ' Runs synchronously inside Load, so the window waits on the web request before finishing
+        ' loading.
+        NajdiUpdate()
+    End Sub
+    Private Sub Vreme_Tick(sender As Object, e As EventArgs) Handles Vreme.Tick
+        MDVreme.Text = FormatDateTime(Now, DateFormat.GeneralDate)
+    End Sub
+
+    Private Sub NajdiUpdate()
+        Dim nov As HttpWebRequest = WebRequest.Create("http://updates.example/WelnoZo/UpdateNov.txt")
+        Dim Odg As HttpWebResponse = nov.GetResponse
+        Dim str As StreamReader
+        str = New StreamReader(Odg.GetResponseStream())
+        Dim html As String
+        html = str.ReadToEnd
+        Dim verzija As String = My.Settings.ProgramVerzija
+        ' Matching is by substring, so any occurrence of the version anywhere in the file counts
+        ' as current; version "1.2" also matches a file containing "1.21".
+        If html.Contains(verzija) Then
+
+            With frmVlez
+                .MdiParent = Me
+                .WindowState = FormWindowState.Normal
+                .StartPosition = FormStartPosition.CenterScreen
+                .MaximizeBox = False
+                .Show()
+                .Focus()
+            End With
+        Else
+            ' End stops the whole program right after launching the updater, so login never opens
+            ' on this path.
+            Process.Start("C:\WelnoZo\Update.exe")
+            End
+        End If
+    End Sub
+    Private Sub MGSifrarniciBanki_Click(sender As Object, e As EventArgs) Handles MGSifrarniciBanki.Click
+        With FrmBanki
+            .MdiParent = Me
+            .Show()
+        End With
+    End Sub
+
+    Private Sub MGKartoteka_Click(sender As Object, e As EventArgs) Handles MGKartoteka.Click
+        With frmKlienti
+            .MdiParent = Me
+            .Show()
+        End With
+    End Sub
+
+    Private Sub MGSifrarniciDrzavi_Click(sender As Object, e As EventArgs) Handles MGSifrarniciDrzavi.Click
+    End Sub
+
+    Private Sub MGSifrarniciMesta_Click(sender As Object, e As EventArgs) Handles MGSifrarniciMesta.Click
+    End Sub
+
+    Private Sub MGInfinity_Click(sender As Object, e As EventArgs) Handles MGInfinity.Click
+
+    End Sub
+End Class
