@@ -51,7 +51,7 @@ Partial Public Class FrmKartoteka
     ''' load an existing client and 1 starts a new one. Any other value leaves only the lookups
     ''' filled.
     ''' </summary>
-    Private Sub FrmKartoteka_Load(sender As Object, e As EventArgs)
+    Private Sub FrmKartoteka_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PopolniSifrarnikMesta()         ' Mesta
         PopolniSifrarnikAccManager()
         PopolniSifrarnikFaza()
@@ -73,7 +73,7 @@ Partial Public Class FrmKartoteka
     ''' <summary>
     ''' Enter acts as Tab, moving focus to the next control in tab order.
     ''' </summary>
-    Private Sub frmKartoteka_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmKartoteka_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If

@@ -5,6 +5,7 @@ Public Class frmGlavna
     Private Sub frmGlavna_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MDVerzija.Text = "WelnoZo v." & My.Settings.ProgramVerzija
         Vreme.Start()
+        Jazici()
         ' Runs synchronously inside Load, so the window waits on the web request before finishing
         ' loading.
         NajdiUpdate()
@@ -14,7 +15,7 @@ Public Class frmGlavna
     End Sub
 
     Private Sub NajdiUpdate()
-        Dim nov As HttpWebRequest = WebRequest.Create("http://updates.example/WelnoZo/UpdateNov.txt")
+        Dim nov As HttpWebRequest = WebRequest.Create(My.Settings.AdresaUpdate)
         Dim Odg As HttpWebResponse = nov.GetResponse
         Dim str As StreamReader
         str = New StreamReader(Odg.GetResponseStream())
@@ -36,7 +37,7 @@ Public Class frmGlavna
         Else
             ' End stops the whole program right after launching the updater, so login never opens
             ' on this path.
-            Process.Start("C:\WelnoZo\Update.exe")
+            Process.Start(My.Settings.PatekaUpdate)
             End
         End If
     End Sub
@@ -58,6 +59,10 @@ Public Class frmGlavna
     End Sub
 
     Private Sub MGSifrarniciMesta_Click(sender As Object, e As EventArgs) Handles MGSifrarniciMesta.Click
+        With frmMesta
+            .MdiParent = Me
+            .Show()
+        End With
     End Sub
 
     Private Sub MGInfinity_Click(sender As Object, e As EventArgs) Handles MGInfinity.Click

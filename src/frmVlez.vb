@@ -129,8 +129,8 @@ Public Class frmVlez
                 My.Settings.PatekaProgram = "C:\Pelvovex\TorsaTix"
                 My.Settings.Save()
             End If
-            frmGlavna.MeniGore.Enabled = True
-            frmGlavna.meniDole.Enabled = True
+            frmGlavna.MGInfinity.Enabled = True
+            frmGlavna.MGSifrarnici.Enabled = True
             ' A password of 1234 opens the password-change form instead, without enabling
             ' MGPodesuvanja or setting MDKorisnik.
             If Loz <> "1234" Then

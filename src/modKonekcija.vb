@@ -1,6 +1,6 @@
 Module modKonekcija
 
-    Public Server As String = "dbserver.example\erpdb"
+    Public Server As String = My.Settings.ServerBaza
     Public Baza As String = "Test"
     Public UserBaza As String = "sa"
     Public PassBaza As String = "<password>"
