@@ -182,7 +182,7 @@ Module modSifrarnici
             KojClen = "tipOpis"
         End If
 
-        sSql = "SELECT tipKluc, tipOpis FROM dFazi WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        sSql = "SELECT tipKluc, tipOpis FROM dTip WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)

@@ -1,0 +1,56 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class StartTests
+    <Fact>
+    Public Sub StartOpensMainWindowWithVersionClockAndLogin()
+        Ui.Start()
+        Dim before = Ui.Run(Function() Ui.Forms.frmGlavna.MDVreme.Text)
+        Thread.Sleep(1500)
+        Ui.Run(Sub()
+                   Dim glavna = Ui.Forms.frmGlavna
+                   Assert.Equal("WelnoZo v." & WelnoZo.My.MySettings.Default.ProgramVerzija, glavna.MDVerzija.Text)
+                   Assert.NotEqual(before, glavna.MDVreme.Text)
+                   Assert.True(Date.TryParse(glavna.MDVreme.Text, New Date))
+                   Assert.True(Ui.Forms.frmVlez.Visible)
+                   Assert.Same(glavna, Ui.Forms.frmVlez.MdiParent)
+                   Assert.False(glavna.MGInfinity.Enabled)
+                   Assert.False(glavna.MGSifrarnici.Enabled)
+               End Sub)
+    End Sub
+
+    Private Shared Function RunProcess(program As String, arguments As String, folder As String) As (Code As Integer, Output As String)
+        Dim info As New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using process = Diagnostics.Process.Start(info)
+            Dim output = process.StandardOutput.ReadToEndAsync()
+            Assert.True(process.WaitForExit(60000), "the program did not end")
+            Return (process.ExitCode, output.Result)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub UpdateFileWithoutTheVersionStartsTheUpdaterAndEnds()
+        Dim folder = Path.Combine(Path.GetTempPath(), "welnozo-update-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        For Each file In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+            IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
+        Next
+        Dim config = Path.Combine(folder, "WelnoZo.exe.config")
+        IO.File.WriteAllText(config, IO.File.ReadAllText(config).
+            Replace("<value>1.0.0</value>", "<value>0.9.9</value>").
+            Replace("http://127.0.0.1:8765/", "http://127.0.0.1:8766/").
+            Replace("stubs/Update/Update.sh", Path.Combine(Ui.Root, "stubs/Update/Update.sh")))
+        Dim result = RunProcess("mono", "WelnoZo.exe", folder)
+        Assert.Contains("updater stand-in ran", result.Output)
+    End Sub
+
+    <Fact>
+    Public Sub LoginExitButtonEndsTheProgram()
+        Dim test = AppDomain.CurrentDomain.BaseDirectory
+        Dim result = RunProcess("mono", "WelnoZo.Tests.exe", test)
+        Assert.Equal(0, result.Code)
+    End Sub
+End Class
