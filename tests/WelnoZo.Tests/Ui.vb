@@ -116,11 +116,12 @@ Public NotInheritable Class Ui
     End Sub
 
     ''' <summary>Starts, then logs in through the login window.</summary>
-    Public Shared Sub Login(user As String, password As String)
+    Public Shared Sub Login(user As String, password As String, Optional remember As Boolean = False)
         Start()
         Run(Sub()
                 Forms.frmVlez.txtKorisnikID.Text = user
                 Forms.frmVlez.txtKorisnikLozinka.Text = password
+                Forms.frmVlez.cbPamtiKorisnik.Checked = remember
                 Forms.frmVlez.btnVlez.PerformClick()
             End Sub)
     End Sub
