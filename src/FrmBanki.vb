@@ -369,7 +369,7 @@ Public Class FrmBanki
         DataAdapter.Fill(DataSet, Tabela)
         ' A missing report file throws here. Pecati has no handler, so the exception reaches the
         ' click event.
-        Dim reportFile = My.Settings.PatekaReport & "\" & Report
+        Dim reportFile = IO.Path.Combine(My.Settings.PatekaReport, Report)
         If Not IO.File.Exists(reportFile) Then _
            Throw New Exception("Unable to locate report file:" & vbCrLf & reportFile)
         Dim ReportDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument

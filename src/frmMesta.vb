@@ -553,7 +553,7 @@ Public Class frmMesta
         ' The DataSet table is named dMesto to match the table the report reads.
         adapter.Fill(dsPodatoci, "dMesto")
 
-        reportPath = My.Settings.PatekaReport & "\" & Report
+        reportPath = Path.Combine(My.Settings.PatekaReport, Report)
 
         ' A missing report file throws here and is not caught in this method.
         If Not File.Exists(reportPath) Then

@@ -89,16 +89,13 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("src/Reports")>  _
-        Public Property PatekaReport() As String
+        Public ReadOnly Property PatekaReport() As String
             Get
                 Return CType(Me("PatekaReport"),String)
             End Get
-            Set
-                Me("PatekaReport") = value
-            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _

@@ -1,11 +1,10 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Threading
 Imports System.Windows.Forms
 
 ''' <summary>
-''' What the tests share: the stand-ins the program talks to (a fresh database), one UI thread on
+''' What the tests share: the stand-ins that test.sh starts (a fresh database), one UI thread on
 ''' which every test drives the program's forms as the program does, and the answers to its
 ''' message boxes, which are recorded and closed as they open.
 ''' </summary>
@@ -13,16 +12,10 @@ Public NotInheritable Class Ui
     Public Shared ReadOnly Root As String = FindRoot()
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
-    Private Shared ReadOnly servers As New List(Of Process)
 
     Shared Sub New()
-        WelnoZo.My.MySettings.Default("ServerBaza") = "127.0.0.1,14331"
-        WelnoZo.My.MySettings.Default("AdresaUpdate") = "http://127.0.0.1:8766/UpdateNov.txt"
-        Dim database = Path.Combine(Path.GetTempPath(), "welnozo-tests-" & Guid.NewGuid().ToString("N") & ".db")
-        StartServer("dotnet", $"""{Root}/stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll"" 14331 ""{database}"" ""{Root}/db/WelnoZo.sql""", 14331)
-        StartServer("python3", $"-m http.server 8766 --bind 127.0.0.1 --directory ""{Root}/stubs/Update""", 8766)
-        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopServers
-        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopServers
+        Driver.UseTestServers()
+        Directory.SetCurrentDirectory(Root)
         Dim ready As New ManualResetEventSlim
         Dim thread As New Thread(AddressOf Pump.Run) With {.IsBackground = True}
         thread.SetApartmentState(ApartmentState.STA)
@@ -39,26 +32,6 @@ Public NotInheritable Class Ui
         End While
         Return folder
     End Function
-
-    Private Shared Sub StopServers(sender As Object, e As EventArgs)
-        For Each running In servers.Where(Function(p) Not p.HasExited)
-            running.Kill()
-        Next
-    End Sub
-
-    Private Shared Sub StartServer(program As String, arguments As String, port As Integer)
-        servers.Add(Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}))
-        For i = 1 To 300
-            Try
-                Using client As New TcpClient("127.0.0.1", port)
-                    Return
-                End Using
-            Catch ex As SocketException
-                Thread.Sleep(100)
-            End Try
-        Next
-        Throw New TimeoutException(program & " did not start")
-    End Sub
 
     Friend Shared Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -126,10 +99,19 @@ Public NotInheritable Class Ui
             End Sub)
     End Sub
 
+    ''' <summary>Makes the grid's row with this key the current one, as a click on it does.</summary>
+    Public Shared Sub [Select](grid As DataGridView, key As Integer)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = key).Cells(0)
+    End Sub
+
+    Public Shared Function Keys(grid As DataGridView) As Integer()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value)).ToArray()
+    End Function
+
     ''' <summary>Runs SQL on the test database through the stand-in; gives the first result's rows.</summary>
     Public Shared Function Sql(query As String) As DataTable
         Dim table As New DataTable
-        Using adapter As New SqlDataAdapter(query, WelnoZo.modKonekcija.KonekcijaGlavna)
+        Using adapter As New SqlDataAdapter(query, "Data Source=" & Driver.Server & ";User ID=sa;Password=test")
             adapter.Fill(table)
         End Using
         Return table
