@@ -15,7 +15,7 @@ for port in 14331 8766; do
 done
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 log=$(mktemp)
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x800x24" mono "$runner" tests/WelnoZo.Tests/bin/Debug/net48/WelnoZo.Tests.exe -noshadow -parallel none "$@" >"$log" 2>&1 || true
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x800x24" mono "$runner" tests/WelnoZo.Tests/bin/Debug/net48/WelnoZo.Tests.exe -noshadow -noappdomain -parallel none "$@" >"$log" 2>&1 || true
 cat "$log"
 summary=$(grep -E "Total: [0-9]+" "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")

@@ -35,7 +35,7 @@ Public Class StartTests
     Public Sub UpdateFileWithoutTheVersionStartsTheUpdaterAndEnds()
         Dim folder = Path.Combine(Path.GetTempPath(), "welnozo-update-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        For Each file In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+        For Each file In Directory.GetFiles(Ui.Folder)
             IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
         Next
         Dim config = Path.Combine(folder, "WelnoZo.exe.config")
@@ -49,8 +49,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub LoginExitButtonEndsTheProgram()
-        Dim test = AppDomain.CurrentDomain.BaseDirectory
-        Dim result = RunProcess("mono", "WelnoZo.Tests.exe", test)
+        Dim result = RunProcess("mono", "WelnoZo.Tests.exe", Ui.Folder)
         Assert.Equal(0, result.Code)
     End Sub
 End Class

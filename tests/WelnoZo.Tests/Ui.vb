@@ -9,6 +9,7 @@ Imports System.Windows.Forms
 ''' message boxes, which are recorded and closed as they open.
 ''' </summary>
 Public NotInheritable Class Ui
+    Public Shared ReadOnly Folder As String = Path.GetDirectoryName(GetType(Ui).Assembly.Location)
     Public Shared ReadOnly Root As String = FindRoot()
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of DialogResult)
@@ -26,7 +27,7 @@ Public NotInheritable Class Ui
     End Sub
 
     Private Shared Function FindRoot() As String
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
+        Dim folder = Ui.Folder
         While Not File.Exists(Path.Combine(folder, "db", "WelnoZo.sql"))
             folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
         End While
@@ -105,7 +106,7 @@ Public NotInheritable Class Ui
     End Sub
 
     Public Shared Function Keys(grid As DataGridView) As Integer()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value)).ToArray()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(0).Value)).ToArray()
     End Function
 
     ''' <summary>Runs SQL on the test database through the stand-in; gives the first result's rows.</summary>
