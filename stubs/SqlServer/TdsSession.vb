@@ -33,7 +33,7 @@ Public Class TdsSession
                     Case &H6 : Send(Done(&HFD, &H20, 0))
                 End Select
             Loop
-        Catch ex As IOException
+        Catch ex As Exception
         Finally
             client.Close()
         End Try
