@@ -35,19 +35,6 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub RememberedUserFillsTheNextLoginUntilUnchecked()
-        Ui.Login("test", "tajna", remember:=True)
-        Ui.Start()
-        Ui.Run(Sub()
-                   Assert.Equal("test", Ui.Forms.frmVlez.txtKorisnikID.Text)
-                   Assert.True(Ui.Forms.frmVlez.cbPamtiKorisnik.Checked)
-               End Sub)
-        Ui.Login("test", "tajna")
-        Ui.Start()
-        Ui.Run(Sub() Assert.Equal("", Ui.Forms.frmVlez.txtKorisnikID.Text))
-    End Sub
-
-    <Fact>
     Public Sub Password1234OpensPasswordChangeInstead()
         Ui.Login("admin", "1234")
         Ui.Run(Sub() Assert.Equal({"FrmPromeniLozinka"}, Children()))

@@ -21,9 +21,10 @@ Public Class StartTests
                End Sub)
     End Sub
 
-    Private Shared Function RunProcess(program As String, arguments As String, folder As String) As (Code As Integer, Output As String)
+    Private Shared Function RunProcess(program As String, arguments As String, folder As String, Optional userData As String = Nothing) As (Code As Integer, Output As String)
         Dim info As New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = folder}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
+        If userData IsNot Nothing Then info.EnvironmentVariables("XDG_DATA_HOME") = userData
         Using process = Diagnostics.Process.Start(info)
             Dim output = process.StandardOutput.ReadToEndAsync()
             Assert.True(process.WaitForExit(60000), "the program did not end")
@@ -51,5 +52,14 @@ Public Class StartTests
     Public Sub LoginExitButtonEndsTheProgram()
         Dim result = RunProcess("mono", "WelnoZo.Tests.exe", Ui.Folder)
         Assert.Equal(0, result.Code)
+    End Sub
+
+    <Fact>
+    Public Sub RememberedUserFillsTheNextStartsLoginUntilUnchecked()
+        Dim userData = Path.Combine(Path.GetTempPath(), "welnozo-settings-" & Guid.NewGuid().ToString("N"))
+        RunProcess("mono", "WelnoZo.Tests.exe test tajna True", Ui.Folder, userData)
+        Assert.Equal("test True", RunProcess("mono", "WelnoZo.Tests.exe", Ui.Folder, userData).Output.TrimEnd())
+        RunProcess("mono", "WelnoZo.Tests.exe test tajna False", Ui.Folder, userData)
+        Assert.Equal(" False", RunProcess("mono", "WelnoZo.Tests.exe", Ui.Folder, userData).Output.TrimEnd())
     End Sub
 End Class
