@@ -1,6 +1,7 @@
 ' The SQLite side of the SQL Server stand-in: it runs T-SQL on one SQLite connection, bridging only
 ' what WelnoZo's SQL needs: + beside a string literal concatenates, 'True'/'False' are bit 1/0,
 ' a MM-dd-yyyy date string is a date, LIKE ignores case, N'' literals, and stored procedures.
+' A text that does not convert to an INT or BIT column's type is refused, as SQL Server does.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -37,6 +38,25 @@ Public Class Database
             For Each batch In Regex.Split(IO.File.ReadAllText(schema), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                 If batch.Trim() = "" Then Continue For
                 If isNew OrElse IsCreateProcedure(batch) Then Execute(batch, Nothing)
+            Next
+        Next
+        RefuseTextInNumberColumns()
+    End Sub
+
+    ''' <summary>
+    ''' SQLite keeps a text that its INT or BIT column cannot convert; SQL Server refuses it. A
+    ''' trigger (for this connection only) on each table ends such an INSERT or UPDATE with an error.
+    ''' </summary>
+    Private Sub RefuseTextInNumberColumns()
+        Dim tables = Execute("SELECT name FROM sqlite_master WHERE type = 'table'", Nothing)(0).Rows.Select(Function(r) CStr(r(0))).ToList()
+        For Each table In tables
+            Dim columns = Execute($"SELECT name, type FROM pragma_table_info('{table}')", Nothing)(0).Rows.
+                Where(Function(r) KindOf(CStr(r(1))) = ColumnKind.Int OrElse KindOf(CStr(r(1))) = ColumnKind.Bit).
+                Select(Function(r) $"typeof(NEW.{r(0)}) = 'text'").ToList()
+            If columns.Count = 0 Then Continue For
+            For Each action In {"INSERT", "UPDATE"}
+                Execute($"CREATE TEMP TRIGGER {table}_{action}_number BEFORE {action} ON main.{table} WHEN {String.Join(" OR ", columns)} " &
+                        $"BEGIN SELECT RAISE(ABORT, 'Conversion failed when converting a text value to the data type of a column of {table}.'); END", Nothing)
             Next
         Next
     End Sub

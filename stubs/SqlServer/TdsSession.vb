@@ -183,7 +183,7 @@ Public Class TdsSession
         Try
             results = db.Execute(sql, parameters, rowsAffected)
         Catch ex As SqliteException
-            Dim number = If(ex.Message.Contains("FOREIGN KEY"), 547, If(ex.Message.Contains("UNIQUE"), 2627, 50000))
+            Dim number = If(ex.Message.Contains("FOREIGN KEY"), 547, If(ex.Message.Contains("UNIQUE"), 2627, If(ex.Message.Contains("Conversion failed"), 245, 50000)))
             Return ErrorResponse(number, ex.Message, isRpc)
         End Try
         Dim output As New MemoryStream

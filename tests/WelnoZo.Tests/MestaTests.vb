@@ -81,6 +81,20 @@ Public Class MestaTests
     End Sub
 
     <Fact>
+    Public Sub TextCodeIsRefusedAndTheListStillLoads()
+        Ui.Sql("INSERT INTO dMesto VALUES (731, 1, 'Prilep', 1, '7500', '048')")
+        Open()
+        Ui.Run(Sub()
+                   NewPlace("Bitola", 1, 1, "Bitola")
+                   Assert.Equal({"Шифрата веќе постои во базата! Пробајте повторно."}, Ui.Messages)
+                   Mesta().Close()
+                   Ui.Forms.frmGlavna.MGSifrarniciMesta.PerformClick()
+                   Assert.Contains(731, Ui.Keys(Mesta().gridBaza))
+               End Sub)
+        Assert.Equal(0, Ui.Sql("SELECT mesKluc FROM dMesto WHERE mesOpis = 'Bitola'").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub DeleteAsksKeepsUsedPlacesAndTellsWhenNoneIsLeft()
         Ui.Sql("DELETE FROM dKlienti; DELETE FROM dMesto")
         Ui.Sql("INSERT INTO dMesto VALUES (721, 1, 'Kumanovo', 1, '1300', '031')")
