@@ -51,7 +51,7 @@ Public Class Database
         Dim tables = Execute("SELECT name FROM sqlite_master WHERE type = 'table'", Nothing)(0).Rows.Select(Function(r) CStr(r(0))).ToList()
         For Each table In tables
             Dim columns = Execute($"SELECT name, type FROM pragma_table_info('{table}')", Nothing)(0).Rows.
-                Where(Function(r) KindOf(CStr(r(1))) = ColumnKind.Int OrElse KindOf(CStr(r(1))) = ColumnKind.Bit).
+                Where(Function(r) {ColumnKind.Int, ColumnKind.Bit}.Contains(KindOf(CStr(r(1))))).
                 Select(Function(r) $"typeof(NEW.{r(0)}) = 'text'").ToList()
             If columns.Count = 0 Then Continue For
             For Each action In {"INSERT", "UPDATE"}
