@@ -376,7 +376,7 @@ Public Class FrmBanki
         ReportDoc.Load(reportFile)
         ' The report's first connection is pointed at Server and Baza before VerifyDatabase checks
         ' it against the schema.
-        ReportDoc.DataSourceConnections.Item(0).SetConnection(Server, Baza, "sa", "<password>")
+        ReportDoc.DataSourceConnections.Item(0).SetConnection(Server, Baza, UserBaza, PassBaza)
 
         ReportDoc.VerifyDatabase()
         ' The filled DataSet replaces the report's own query, so the printed rows come from

@@ -124,6 +124,24 @@ Namespace My
                 Return CType(Me("PatekaUpdate"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property UserBaza() As String
+            Get
+                Return CType(Me("UserBaza"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property PassBaza() As String
+            Get
+                Return CType(Me("PassBaza"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
