@@ -128,7 +128,7 @@ Public Class FrmBanki
     End Sub
     Private Sub btnPromeni_Click(sender As Object, e As EventArgs) Handles btnPromeni.Click
         If NovVnes = 1 Then
-            NovPodatok()
+            If Not NovPodatok() Then Exit Sub
             btnNov.Enabled = True
             gridBaza.Enabled = True
             NovVnes = 0
@@ -174,8 +174,9 @@ Public Class FrmBanki
             End If
         End If
     End Sub
-    Private Sub NovPodatok()
-        ' The key "0" counts as missing. txtLice is the only optional field.
+    Private Function NovPodatok() As Boolean
+        ' The key "0" counts as missing. txtLice is the only optional field. Only a stored bank
+        ' gives True, so new-entry mode stays open after a message.
         If txtKluc.Text = "0" Or txtOpis.Text = "" Or txtZiro.Text = "" Or txtDanBroj.Text = "" Then
             MsgBox("Молиме внесете шифра или димензија! ", vbInformation + vbOKOnly, "Zenvinor - Грешка при внесување!")
         Else
@@ -200,6 +201,7 @@ Public Class FrmBanki
                 KonBanki.Close()
 
                 PopolniTabela()
+                Return True
             Catch ex As Exception
                 ' Both messages are shown for any failure, and the second one always blames a
                 ' duplicate key.
@@ -207,7 +209,7 @@ Public Class FrmBanki
                 MsgBox("Шифрата веќе постои во базата! Пробајте повторно.", , "Грешка при извршување!")
             End Try
         End If
-    End Sub
+    End Function
     Private Sub PromeniPodatok()
         Dim KonBanki As New SqlConnection
         Dim KomBanki As New SqlCommand

@@ -57,6 +57,7 @@ Public Class BankiTests
         Ui.Run(Sub()
                    NewBank(Nothing, "", "100")
                    Assert.Equal({"Молиме внесете шифра или димензија! "}, Ui.Messages)
+                   Assert.Equal("Внеси", Banki().btnPromeni.Text)
                    Ui.Messages.Clear()
                    NewBank("901", "Druga", "100")
                    Assert.Equal("Шифрата веќе постои во базата! Пробајте повторно.", Ui.Messages.Last())
