@@ -15,16 +15,23 @@ Public Class frmGlavna
     End Sub
 
     Private Sub NajdiUpdate()
-        Dim nov As HttpWebRequest = WebRequest.Create(My.Settings.AdresaUpdate)
-        Dim Odg As HttpWebResponse = nov.GetResponse
-        Dim str As StreamReader
-        str = New StreamReader(Odg.GetResponseStream())
-        Dim html As String
-        html = str.ReadToEnd
+        ' Without an answer from the update server (offline, unreachable, an error) the program
+        ' starts as it is: html then holds just its own version.
+        Dim html As String = My.Settings.ProgramVerzija
+        Try
+            Dim nov As HttpWebRequest = WebRequest.Create(My.Settings.AdresaUpdate)
+            Dim Odg As HttpWebResponse = nov.GetResponse
+            Dim str As StreamReader
+            str = New StreamReader(Odg.GetResponseStream())
+            html = str.ReadToEnd
+            str.Close()
+            Odg.Close()
+        Catch ex As WebException
+        End Try
         Dim verzija As String = My.Settings.ProgramVerzija
-        ' Matching is by substring, so any occurrence of the version anywhere in the file counts
-        ' as current; version "1.2" also matches a file containing "1.21".
-        If html.Contains(verzija) Then
+        ' The version counts only as a word of its own in the file, so version "1.2" does not
+        ' match a file containing "1.21".
+        If html.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries).Contains(verzija) Then
 
             With frmVlez
                 .MdiParent = Me

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 ''' Runs the program's main window in a process of its own, under the program's own config. With a
 ''' user, a password and True or False it logs in with "Запамти корисник" so set; without them it
 ''' prints what the login window shows (ID and box) and clicks its Exit button, whose End ends the
-''' whole process.
+''' whole process. A single argument is the update file's address.
 ''' </summary>
 Public Module Driver
     Public Const Server As String = "127.0.0.1,14331"
@@ -17,6 +17,7 @@ Public Module Driver
 
     Sub Main(args As String())
         UseTestServers()
+        If args.Length = 1 Then WelnoZo.My.MySettings.Default("AdresaUpdate") = args(0)
         Dim glavna = WelnoZo.My.MyProject.Forms.frmGlavna
         Dim vlez = WelnoZo.My.MyProject.Forms.frmVlez
         AddHandler glavna.Shown, Sub()

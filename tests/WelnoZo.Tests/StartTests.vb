@@ -19,6 +19,8 @@ Public Class StartTests
                    Assert.False(glavna.MGInfinity.Enabled)
                    Assert.False(glavna.MGSifrarnici.Enabled)
                End Sub)
+        ' An update server that answers with an error still leads to the login window.
+        Assert.Equal(0, RunProcess("mono", "WelnoZo.Tests.exe http://127.0.0.1:8766/Nema.txt", Ui.Folder).Code)
     End Sub
 
     Private Shared Function RunProcess(program As String, arguments As String, folder As String, Optional userData As String = Nothing) As (Code As Integer, Output As String)
@@ -40,12 +42,16 @@ Public Class StartTests
             IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
         Next
         Dim config = Path.Combine(folder, "WelnoZo.exe.config")
-        IO.File.WriteAllText(config, IO.File.ReadAllText(config).
-            Replace("<value>1.0.0</value>", "<value>0.9.9</value>").
-            Replace("http://127.0.0.1:8765/", "http://127.0.0.1:8766/").
-            Replace("stubs/Update/Update.sh", Path.Combine(Ui.Root, "stubs/Update/Update.sh")))
-        Dim result = RunProcess("mono", "WelnoZo.exe", folder)
-        Assert.Contains("updater stand-in ran", result.Output)
+        Dim original = IO.File.ReadAllText(config)
+        ' The file holds "1.0.0": an older version, and one that is only its beginning.
+        For Each version In {"0.9.9", "1.0"}
+            IO.File.WriteAllText(config, original.
+                Replace("<value>1.0.0</value>", "<value>" & version & "</value>").
+                Replace("http://127.0.0.1:8765/", "http://127.0.0.1:8766/").
+                Replace("stubs/Update/Update.sh", Path.Combine(Ui.Root, "stubs/Update/Update.sh")))
+            Dim result = RunProcess("mono", "WelnoZo.exe", folder)
+            Assert.Contains("updater stand-in ran", result.Output)
+        Next
     End Sub
 
     <Fact>
