@@ -25,6 +25,7 @@ Public Class frmPromeniLozinka
         conCus.Open()
         Dim reader1 As SqlDataReader = command1.ExecuteReader
         If (reader1.HasRows) Then
+            conCus.Close()
 
             If txtLozinka.Text = txtPotvrda.Text Then
                 PromeniLozinka()
@@ -37,6 +38,7 @@ Public Class frmPromeniLozinka
                 Exit Sub
             End If
         Else
+            conCus.Close()
             MsgBox("Погрешни корисничко ID или лозинка", MsgBoxStyle.Information, "Примерко")
             txtLozinka.Focus()
             Exit Sub

@@ -82,6 +82,7 @@ Public Class frmVlez
         Dim result As SqlDataReader = inpCommand.ExecuteReader()
         ' Any row returned by Login counts as a valid login; its contents are not read.
         If result.HasRows = True Then
+            conLogin.Close()
 
             Dim konInfo As New SqlConnection
             Dim comInfo As New SqlCommand
@@ -157,6 +158,7 @@ Public Class frmVlez
                 Me.Close()
             End If
         Else
+            conLogin.Close()
             MsgBox("Погрешни корисничко ID или лозинка", vbInformation, "Zenvinor")
             txtKorisnikID.Focus()
         End If
