@@ -157,9 +157,8 @@ Partial Public Class FrmKartoteka
         cmd.Parameters.AddWithValue("@kliBanka1", CStr(CInt(cmbBanka1.SelectedValue)))
         cmd.Parameters.AddWithValue("@kliZiro2", txtZiro2.Text)
         cmd.Parameters.AddWithValue("@kliBanka2", CStr(CInt(cmbBanka2.SelectedValue)))
-        ' Unlike Promeni, this calls ToString on the selected value directly. With no operator
-        ' selected it throws NullReferenceException before any insert.
-        cmd.Parameters.AddWithValue("@kliOperator", cmbOperator.SelectedValue.ToString)
+        ' As in Promeni, no operator selected is sent as "0".
+        cmd.Parameters.AddWithValue("@kliOperator", CStr(CInt(cmbOperator.SelectedValue)))
         ' Dates are sent as MM-dd-yyyy strings, so SQL Server must read them month-first. If it
         ' reads day-first, dates with a day of 12 or less swap day and month.
         cmd.Parameters.AddWithValue("@kliOperatorData", Format(txtDataOperator.Value, "MM-dd-yyyy"))

@@ -143,6 +143,27 @@ Public Class KlientiTests
         Assert.Equal({"Драган", "Петровски", "3", "2", "900", "2", "True"}, row.ItemArray.Select(Function(v) CStr(v)).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub NewClientWithoutAnOperatorIsStoredWithOperatorZeroAsAnEditIs()
+        Open()
+        Ui.Sql("INSERT INTO dOperatori VALUES (0, N'Нема')")
+        Try
+            Ui.Run(Sub()
+                       Lista().btnNov.PerformClick()
+                       With Ui.Forms.FrmKartoteka
+                           .txtImeKlient.Text = "Без оператор"
+                           .cmbMesto.SelectedValue = "900"
+                           .cmbOperator.SelectedIndex = -1
+                           .btnPromeni.PerformClick()
+                           .btnBaraj.PerformClick()
+                       End With
+                   End Sub)
+            Assert.Equal(0, CInt(Ui.Sql("SELECT kliOperator FROM dKlienti WHERE kliKluc = 1004").Rows(0)(0)))
+        Finally
+            Ui.Sql("DELETE FROM dKlienti WHERE kliKluc = 1004; DELETE FROM dOperatori WHERE opeKluc = 0")
+        End Try
+    End Sub
+
     Private Shared Sub Press(control As Control, key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(key)})
     End Sub
