@@ -355,6 +355,8 @@ Private Sub PodgotviBarajSpored()
     End Sub
 
     Private Sub btnPromeni_Click(sender As Object, e As EventArgs) Handles btnPromeni.Click
+        ' With no card (nothing listed) there is no client to edit.
+        If DataPregled.CurrentItem Is Nothing Then Exit Sub
         NovKlient = 0
         ' Needs a current card whose key label holds an integer.
         ZaKlient = CInt(DataPregled.CurrentItem.Controls().Item("txtKluc").Text)

@@ -1,6 +1,7 @@
 ' Stand-in for the Visual Basic PowerPacks DataRepeater, which is not to be had here.
 ' It shows one card, its ItemTemplate, holding the current record of its BindingSource: the
-' template's controls are bound to that source, so they follow it as a navigator moves.
+' template's controls are bound to that source, so they follow it as a navigator moves. With no
+' record there is no current item.
 Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
@@ -33,7 +34,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public ReadOnly Property CurrentItem As DataRepeaterItem
             Get
-                Return ItemTemplate
+                Return If(source Is Nothing OrElse source.Count = 0, Nothing, ItemTemplate)
             End Get
         End Property
 

@@ -95,6 +95,9 @@ Public Class KlientiTests
                    Assert.Equal("Внеси нов", Ui.Forms.FrmKartoteka.btnPromeni.Text)
                    Assert.Equal("1004", Ui.Forms.FrmKartoteka.txtKluc.Text)
                    Ui.Forms.FrmKartoteka.btnBaraj.PerformClick()
+                   Lista().txtBaraj.Text = "Нема таков"
+                   Lista().btnPromeni.PerformClick()
+                   Assert.DoesNotContain("FrmKartoteka", Ui.Forms.frmGlavna.MdiChildren.Select(Function(f) f.Name))
                    Lista().btnIzlezi.PerformClick()
                    Assert.DoesNotContain("frmKlienti", Ui.Forms.frmGlavna.MdiChildren.Select(Function(f) f.Name))
                End Sub)
