@@ -103,13 +103,14 @@ Module modSifrarnici
         Dim bndBinding As New BindingSource
 
         ' BarajPo 0 searches by key, and both names are set to the same column, so the OR repeats
-        ' one test. BarajPo 1 changes only KojClen. Any other value leaves both names as they were
-        ' before the call.
+        ' one test. BarajPo 1 sets both to the description. Any other value leaves both names as
+        ' they were before the call.
         If BarajPo = 0 Then
             KojClen = "opeKluc"
             KojClen2 = "opeKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "opeIme"
+            KojClen2 = "opeIme"
         End If
 
         ' Only column names from the literals above are joined into the SQL text, while the typed
@@ -180,6 +181,7 @@ Module modSifrarnici
             KojClen2 = "tipKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "tipOpis"
+            KojClen2 = "tipOpis"
         End If
 
         sSql = "SELECT tipKluc, tipOpis FROM dTip WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
@@ -243,6 +245,7 @@ Module modSifrarnici
             KojClen2 = "fazKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "fazOpis"
+            KojClen2 = "fazOpis"
         End If
 
         sSql = "SELECT fazKluc, fazOpis FROM dFazi WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
@@ -310,9 +313,10 @@ Module modSifrarnici
             KojClen2 = "manKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "manIme"
+            KojClen2 = "manIme"
         End If
 
-        sSql = "SELECT manIme, manPrezime, manEmail FROM dAccManager WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        sSql = "SELECT manKluc, manIme, manPrezime, manEmail FROM dAccManager WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
@@ -372,10 +376,11 @@ Module modSifrarnici
             KojClen = "regKluc"
             KojClen2 = "regKluc"
         ElseIf BarajPo = 1 Then
-            KojClen = "drzOpis"
+            KojClen = "regOpis"
+            KojClen2 = "regOpis"
         End If
 
-        sSql = "SELECT drzOpis, regOpisLat FROM dRegion WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        sSql = "SELECT regKluc, regOpis FROM dRegion WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
@@ -435,10 +440,11 @@ Module modSifrarnici
             KojClen = "drzKluc"
             KojClen2 = "drzKluc"
         ElseIf BarajPo = 1 Then
-            KojClen = "mesIme"
+            KojClen = "drzOpis"
+            KojClen2 = "drzOpis"
         End If
 
-        sSql = "SELECT drzOpis, drzOpisLat FROM dDrzava WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        sSql = "SELECT drzKluc, drzOpis FROM dDrzava WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
@@ -471,7 +477,7 @@ Module modSifrarnici
         conSql.ConnectionString = KonekcijaGlavna
         Dim dsSql As DataSet
         Dim bndBinding As New BindingSource
-        sSql = "SELECT mesKluc, mesOpis FROM dMesta"
+        sSql = "SELECT mesKluc, mesOpis FROM dMesto"
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dsSql = New DataSet
         dasqlAdapter.Fill(dsSql, "dMesta")
@@ -499,9 +505,10 @@ Module modSifrarnici
             KojClen2 = "mesKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "mesOpis"
+            KojClen2 = "mesOpis"
         End If
 
-        sSql = "SELECT mesOpis, mesDrzava, mesRegion FROM dMesta WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        sSql = "SELECT mesKluc, mesOpis, mesDrzava, mesRegion FROM dMesto WHERE " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
@@ -566,11 +573,12 @@ Module modSifrarnici
             KojClen2 = "banKluc"
         ElseIf BarajPo = 1 Then
             KojClen = "banOpis"
+            KojClen2 = "banOpis"
         End If
 
-        ' Operator precedence makes AND bind tighter than OR. Keep this in mind when adding
-        ' conditions to this string.
-        sSql = "SELECT banKluc, banOpis FROM dbanki WHERE banKluc > 0 AND " & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%'"
+        ' AND binds tighter than OR, so the two LIKE tests are bracketed and the key filter holds
+        ' for both.
+        sSql = "SELECT banKluc, banOpis FROM dbanki WHERE banKluc > 0 AND (" & KojClen & " LIKE @Prebaraj + '%' OR " & KojClen2 & " LIKE @Prebaraj + '%')"
 
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)

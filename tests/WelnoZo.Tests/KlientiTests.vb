@@ -196,6 +196,8 @@ Public Class KlientiTests
                    Dim banka = card.cmbBanka2.SelectedValue
                    Press(card.cmbBanka2, Keys.F2)
                    Assert.DoesNotContain(0, Ui.Keys(Ui.Forms.FrmPrikazSifrarnik.gridBaza))
+                   Ui.Forms.FrmPrikazSifrarnik.txtPrebaraj.Text = "0"
+                   Assert.DoesNotContain(0, Ui.Keys(Ui.Forms.FrmPrikazSifrarnik.gridBaza))
                    Ui.Forms.FrmPrikazSifrarnik.RadButton2.PerformClick()
                    Assert.Equal(banka, card.cmbBanka2.SelectedValue)
                    Assert.DoesNotContain("FrmPrikazSifrarnik", Ui.Forms.frmGlavna.MdiChildren.Select(Function(f) f.Name))
