@@ -84,12 +84,11 @@ Public Class FrmBanki
 
                 While CitajBPol.Read
 
-                    ' A NULL column comes back as DBNull. The assignment then throws and leaves
-                    ' this field and the later ones unchanged.
-                    txtOpis.Text = CitajBPol.GetValue(1)
-                    txtZiro.Text = CitajBPol.GetValue(2)
-                    txtDanBroj.Text = CitajBPol.GetValue(3)
-                    txtLice.Text = CitajBPol.GetValue(4)
+                    ' A NULL column comes back as DBNull, which shows as an empty field.
+                    txtOpis.Text = CitajBPol.GetValue(1).ToString
+                    txtZiro.Text = CitajBPol.GetValue(2).ToString
+                    txtDanBroj.Text = CitajBPol.GetValue(3).ToString
+                    txtLice.Text = CitajBPol.GetValue(4).ToString
 
                 End While
             End If
