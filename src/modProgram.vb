@@ -160,7 +160,7 @@ Module modProgram
     Sub ZapisiLog(ByVal poraka As String)
         Dim SW As System.IO.StreamWriter
         SW = System.IO.File.AppendText(My.MySettings.Default.PatekaProgram & "\Log_" & Now.Year & "_" & Now.Month & ".log")
-        SW.WriteLine(novlog.ZapisiLinijaVoLogGreska(Now.Date.ToLongDateString, KorisnikID, poraka, IPAdresa(2).ToString))
+        SW.WriteLine(novlog.ZapisiLinijaVoLogGreska(Now.Date.ToLongDateString, KorisnikID, poraka, IPAdresa(Math.Min(2, IPAdresa.Length - 1)).ToString))
 
         SW.Close()
     End Sub
@@ -168,7 +168,7 @@ Module modProgram
     Sub ZapisiLogGreska(ByVal poraka As String)
         Dim SW As System.IO.StreamWriter
         SW = System.IO.File.AppendText(My.MySettings.Default.PatekaProgram & "\LogGreski_" & Now.Year & "_" & Now.Month & ".log")
-        SW.WriteLine(novlog.ZapisiLinijaVoLogGreska(Now.Date.ToLongDateString, KorisnikID, poraka, IPAdresa(2).ToString))
+        SW.WriteLine(novlog.ZapisiLinijaVoLogGreska(Now.Date.ToLongDateString, KorisnikID, poraka, IPAdresa(Math.Min(2, IPAdresa.Length - 1)).ToString))
 
         SW.Close()
     End Sub
