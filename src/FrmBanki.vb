@@ -155,7 +155,11 @@ Public Class FrmBanki
 
     End Sub
     Private Sub btnPecati_Click(sender As Object, e As EventArgs) Handles btnPecati.Click
-        Pecati()
+        Try
+            Pecati()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Грешка при извршување!")
+        End Try
     End Sub
     Private Sub btnIzlezi_Click(sender As Object, e As EventArgs) Handles btnIzlezi.Click
         ' While a new entry is open, this button only restores edit mode. Otherwise it closes the
@@ -202,6 +206,7 @@ Public Class FrmBanki
                 PopolniTabela()
                 Return True
             Catch ex As Exception
+                KonBanki.Close()
                 ' Both messages are shown for any failure, and the second one always blames a
                 ' duplicate key.
                 MsgBox(ex.ToString)
@@ -243,6 +248,7 @@ Public Class FrmBanki
                     Catch ex As Exception
                     End Try
                 Catch ex As Exception
+                    KonBanki.Close()
 
                     MsgBox("Шифрата не трпи промени! Ако имате грешка во шифрата, избришете го податокот и внесете го како нов.", MsgBoxStyle.Critical, "Zenvinor - Грешка при извршување!")
                 End Try
@@ -282,6 +288,7 @@ Public Class FrmBanki
                     MsgBox("Базата е празна!",, "Грешка при извршување!")
                 End Try
             Catch ex As Exception
+                KonBanki.Close()
                 ' Every failure of the delete is reported as the record being linked to other
                 ' data.
                 MsgBox("Податокот моментално е врзан со други табели и податоци! ",, "Грешка при извршување!")

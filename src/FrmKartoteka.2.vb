@@ -258,6 +258,7 @@ Partial Public Class FrmKartoteka
                     MsgBox("Базата е празна!", , "Грешка при извршување!")
                 End Try
             Catch ex As Exception
+                con.Close()
                 ' Any failure of the delete, including a connection error, shows the message about
                 ' links to other tables.
                 MsgBox("Податокот моментално е врзан со други табели и податоци! ", , "Грешка при извршување!")

@@ -303,7 +303,11 @@ Public Class frmMesta
     End Sub
 
     Private Sub btnPecati_Click(sender As Object, e As EventArgs) Handles btnPecati.Click
-        Pecati()
+        Try
+            Pecati()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Грешка при извршување!")
+        End Try
     End Sub
 
     ''' <summary>
@@ -353,6 +357,7 @@ Public Class frmMesta
             PopolniTabela()
 
         Catch ex As Exception
+            Kon.Close()
             MsgBox("Шифрата веќе постои во базата! Пробајте повторно.", MsgBoxStyle.OkOnly, "Грешка при извршување!")
         End Try
 
@@ -397,6 +402,7 @@ Public Class frmMesta
                     End Try
 
                 Catch ex As Exception
+                    Kon.Close()
                     MsgBox("Шифрата не трпи промени! Ако имате грешка во шифрата, избришете го податокот и внесете го како нов.", MsgBoxStyle.Critical, "Zenvinor - Грешка при извршување!")
                 End Try
 
@@ -440,6 +446,7 @@ Public Class frmMesta
                     End Try
 
                 Catch ex As Exception
+                    Kon.Close()
                     MsgBox("Податокот моментално е врзан со други табели и податоци! ", MsgBoxStyle.OkOnly, "Грешка при извршување!")
                 End Try
 

@@ -69,7 +69,7 @@ Module modProgram
         MacedonianInput = InputLanguage.CurrentInputLanguage
         EnglishInput = InputLanguage.CurrentInputLanguage
         CroatianInput = InputLanguage.CurrentInputLanguage
-        For i = 1 To InputLanguage.InstalledInputLanguages.Count - 1
+        For i = 0 To InputLanguage.InstalledInputLanguages.Count - 1
             If InputLanguage.InstalledInputLanguages(i).LayoutName.Contains("Macedonian") Then
                 MacedonianInput = InputLanguage.InstalledInputLanguages(i)
             ElseIf InputLanguage.InstalledInputLanguages(i).LayoutName.Contains("Croatian") Then
@@ -97,14 +97,14 @@ Module modProgram
         If mes = 2 Then
             VkupnoDenoviVoMesecot = 28
         End If
-        If (godina = 2008 Or godina = 2012 Or godina = 2016 Or godina = 2020 Or godina = 2024 Or godina = 2028 Or godina = 2032 Or godina = 2036) And mes = 2 Then
+        If Date.IsLeapYear(godina) And mes = 2 Then
             VkupnoDenoviVoMesecot = 29
         End If
 
         Dim VkupenBrojCasovi As Integer = 0
 
-        Dim startDate As Date = Format("01-" & CasoviZaMesec & "-" & CasoviZaGodina)
-        Dim endDate As Date = Format(VkupnoDenoviVoMesecot & "-" & CasoviZaMesec & "-" & CasoviZaGodina)
+        Dim startDate As Date = New Date(CasoviZaGodina, CasoviZaMesec, 1)
+        Dim endDate As Date = New Date(CasoviZaGodina, CasoviZaMesec, VkupnoDenoviVoMesecot)
         Do While startDate <= endDate
 
             Dim n = startDate.DayOfWeek
