@@ -264,13 +264,13 @@ Public Class frmMesta
         cmbDrzava.Text = "Одберете:"
     End Sub
     ''' <summary>
-    ''' In add mode the form leaves add mode after the insert whether it succeeded or not, and
-    ''' NovPodatok reports its own errors. Otherwise the current record is updated, the table is
-    ''' reloaded, and the saved position is written back.
+    ''' In add mode the form leaves add mode once the insert succeeded; NovPodatok reports its own
+    ''' errors, and add mode stays for another try. Otherwise the current record is updated, the
+    ''' table is reloaded, and the saved position is written back.
     ''' </summary>
     Private Sub btnPromeni_Click(sender As Object, e As EventArgs) Handles btnPromeni.Click
         If NovVnes = 1 Then
-            NovPodatok()
+            If Not NovPodatok() Then Exit Sub
             btnNov.Enabled = True
             gridBaza.Enabled = True
             NovVnes = 0
@@ -331,9 +331,9 @@ Public Class frmMesta
     End Sub
     ''' <summary>
     ''' Inserts the fields as a new place. A combo with no value gives Nothing, which CType turns
-    ''' into 0, so "0" is sent.
+    ''' into 0, so "0" is sent. True once the place is stored.
     ''' </summary>
-    Private Sub NovPodatok()
+    Private Function NovPodatok() As Boolean
         Dim Kon As New SqlConnection
         Dim Com As New SqlCommand
         Dim Query As String
@@ -355,13 +355,14 @@ Public Class frmMesta
             ' The table is reloaded only after a successful insert.
             Kon.Close()
             PopolniTabela()
+            Return True
 
         Catch ex As Exception
             Kon.Close()
             MsgBox("Шифрата веќе постои во базата! Пробајте повторно.", MsgBoxStyle.OkOnly, "Грешка при извршување!")
         End Try
 
-    End Sub
+    End Function
     ''' <summary>
     ''' Key "0" is never updated. The key appears only in WHERE, so editing txtKluc targets another
     ''' row or none rather than renaming the record. The message below tells the user to delete and

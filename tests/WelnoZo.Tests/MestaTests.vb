@@ -72,6 +72,7 @@ Public Class MestaTests
                        Assert.Empty(Ui.Messages)
                        NewPlace("711", 1, 1, "Друго")
                        Assert.Equal({"Шифрата веќе постои во базата! Пробајте повторно."}, Ui.Messages)
+                       Assert.Equal("Внеси", .btnPromeni.Text)
                    End With
                End Sub)
         Dim row = Ui.Sql("SELECT mesOpis, mesDrzava, mesRegion FROM dMesto WHERE mesKluc = 711").Rows(0)
