@@ -222,8 +222,11 @@ Partial Public Class FrmKartoteka
         ' its current value. A changed txtKluc updates no row instead of renaming one.
         cmd.Parameters.AddWithValue("@kliKlucWhere", txtKluc.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     ''' <summary>
