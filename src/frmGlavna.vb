@@ -15,9 +15,10 @@ Public Class frmGlavna
     End Sub
 
     Private Sub NajdiUpdate()
+        Dim verzija As String = My.Settings.ProgramVerzija
         ' Without an answer from the update server (offline, unreachable, an error) the program
         ' starts as it is: html then holds just its own version.
-        Dim html As String = My.Settings.ProgramVerzija
+        Dim html As String = verzija
         Try
             Dim nov As HttpWebRequest = WebRequest.Create(My.Settings.AdresaUpdate)
             Dim Odg As HttpWebResponse = nov.GetResponse
@@ -28,7 +29,6 @@ Public Class frmGlavna
             Odg.Close()
         Catch ex As WebException
         End Try
-        Dim verzija As String = My.Settings.ProgramVerzija
         ' The version counts only as a word of its own in the file, so version "1.2" does not
         ' match a file containing "1.21".
         If html.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries).Contains(verzija) Then
