@@ -67,18 +67,15 @@ Public Class FrmBanki
             txtKluc.Text = gridBaza.CurrentRow.Cells(0).Value.ToString
 
             Dim KonBanki As New SqlConnection
-            Dim KomBanki As New SqlCommand
             KonBanki.ConnectionString = KonekcijaGlavna
             Dim CitajBPol As SqlDataReader
             q = "SELECT banKluc, banOpis, banZiro, banDanBroj, banLice FROM dBanki WHERE banKluc=@kluc"
-            KomBanki.CommandText = q
-            KomBanki.Connection = KonBanki
             KonBanki.Open()
 
-            Dim da As New SqlCommand(q, KonBanki)
-            da.Parameters.AddWithValue("@kluc", txtKluc.Text)
+            Dim KomBanki As New SqlCommand(q, KonBanki)
+            KomBanki.Parameters.AddWithValue("@kluc", txtKluc.Text)
 
-            CitajBPol = da.ExecuteReader()
+            CitajBPol = KomBanki.ExecuteReader()
 
             If CitajBPol.HasRows Then
 
@@ -184,22 +181,19 @@ Public Class FrmBanki
             MsgBox("Молиме внесете шифра или димензија! ", vbInformation + vbOKOnly, "Zenvinor - Грешка при внесување!")
         Else
             Dim KonBanki As New SqlConnection
-            Dim KomBanki As New SqlCommand
 
             KonBanki.ConnectionString = KonekcijaGlavna
             Try
                 Dim q As String = "INSERT INTO dBanki(banKluc, banOpis, banZiro, banDanBroj, banLice) values (@kluc, @opis, @ziro, @danbroj, @lice)"
-                KomBanki.CommandText = q
-                KomBanki.Connection = KonBanki
                 KonBanki.Open()
 
-                Dim da As New SqlCommand(q, KonBanki)
-                da.Parameters.AddWithValue("@kluc", txtKluc.Text)
-                da.Parameters.AddWithValue("@opis", txtOpis.Text)
-                da.Parameters.AddWithValue("@ziro", txtZiro.Text)
-                da.Parameters.AddWithValue("@danbroj", txtDanBroj.Text)
-                da.Parameters.AddWithValue("@lice", txtLice.Text)
-                da.ExecuteNonQuery()
+                Dim KomBanki As New SqlCommand(q, KonBanki)
+                KomBanki.Parameters.AddWithValue("@kluc", txtKluc.Text)
+                KomBanki.Parameters.AddWithValue("@opis", txtOpis.Text)
+                KomBanki.Parameters.AddWithValue("@ziro", txtZiro.Text)
+                KomBanki.Parameters.AddWithValue("@danbroj", txtDanBroj.Text)
+                KomBanki.Parameters.AddWithValue("@lice", txtLice.Text)
+                KomBanki.ExecuteNonQuery()
 
                 KonBanki.Close()
 
@@ -213,6 +207,7 @@ Public Class FrmBanki
                 MsgBox("Шифрата веќе постои во базата! Пробајте повторно.", , "Грешка при извршување!")
             End Try
         End If
+        Return False
     End Function
     Private Sub PromeniPodatok()
         Dim KonBanki As New SqlConnection
@@ -299,17 +294,12 @@ Public Class FrmBanki
         Dim KonBanki As New SqlConnection
         Dim da As SqlDataAdapter
         Dim ds As DataSet
-        Dim dv As DataView
         Dim bs As New BindingSource
-        Dim vo As String
         Dim q As String
         KonBanki.ConnectionString = KonekcijaGlavna
         Try
             BarajTxt = txtBaraj
-            vo = BarajVoSifrarnik(" banKluc", "banOpis", "banOpis", " dBanki", "")
-
-
-            q = vo
+            q = BarajVoSifrarnik(" banKluc", "banOpis", "banOpis", " dBanki", "")
 
             da = New SqlDataAdapter(q, KonBanki)
             ds = New DataSet
@@ -330,19 +320,16 @@ Public Class FrmBanki
     Private Sub MaxSifra()
         Try
             Dim Konekcija As New SqlConnection
-            Dim Komanda As New SqlCommand
             Dim MaxKlucRead As SqlDataReader
             Dim q As String
             Dim MaxKluc As String
 
             Konekcija.ConnectionString = KonekcijaGlavna
             q = "SELECT Max(banKluc) FROM dBanki"
-            Komanda.CommandText = q
-            Komanda.Connection = Konekcija
             Konekcija.Open()
 
-            Dim da As New SqlCommand(q, Konekcija)
-            MaxKlucRead = da.ExecuteReader()
+            Dim Komanda As New SqlCommand(q, Konekcija)
+            MaxKlucRead = Komanda.ExecuteReader()
             If MaxKlucRead.HasRows Then
                 While MaxKlucRead.Read
                     ' On an empty table MAX still returns one row holding NULL, so CDbl throws and
@@ -354,9 +341,6 @@ Public Class FrmBanki
                 End While
             Else
                 txtKluc.Text = 1
-                Try
-                Catch ex As Exception
-                End Try
             End If
             Konekcija.Close()
         Catch ex As Exception

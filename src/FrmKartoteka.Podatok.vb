@@ -34,9 +34,8 @@ Partial Public Class FrmKartoteka
     Private Sub PopolniPolinja()
         Dim veskiSQL As String
         Dim con As New SqlConnection
-        Dim cmd As New SqlCommand
         con.ConnectionString = KonekcijaGlavna
-        Dim da As SqlDataReader
+        Dim datareader As SqlDataReader
 
         veskiSQL = " SELECT kliKluc, kliIme, kliPrezime, kliFaza, kliTip, kliAccManager, kliArhivskiBroj," & _
          " kliAdresa, kliMesto, kliTel1, kliTel2, kliFax, kliEmail, kliWeb, kliDirektor, kliKontakt," & _
@@ -45,58 +44,54 @@ Partial Public Class FrmKartoteka
          " kliOperator, kliOperatorData, kliImeLatin, kliPrezimeLatin, kliDataVnes, kliPasiven, " & _
          "manKluc, manIme FROM dKlienti, dAccManager WHERE kliAccManager = manKluc AND kliKluc = @ZaKlient"
 
-        cmd.CommandText = veskiSQL
-        cmd.Connection = con
         con.Open()
 
-        Dim cmd1 As New SqlCommand(veskiSQL, con)
-        ' Appending an empty string makes a Nothing key become "", so the query matches nothing
-        ' instead of failing on a missing parameter value.
-        cmd1.Parameters.AddWithValue("@ZaKlient", CStr(ZaKlient) & "")
-        da = cmd1.ExecuteReader
+        Dim cmd As New SqlCommand(veskiSQL, con)
+        cmd.Parameters.AddWithValue("@ZaKlient", CStr(ZaKlient))
+        datareader = cmd.ExecuteReader
 
         ' With no rows the form keeps whatever it showed before. A caller wanting blank fields
         ' must clear them first.
-        If da.HasRows Then
-            While da.Read
+        If datareader.HasRows Then
+            While datareader.Read
                 ' A NULL column arrives as DBNull, and converting it to String throws. The fields
                 ' before that column stay filled.
-                txtKluc.Text = da.GetValue(0)
-                txtImeKlient.Text = da.GetValue(1)
-                txtPrezime.Text = da.GetValue(2)
-                cmbFaza.SelectedValue = CInt(da.GetValue(3))
-                cmbTip.SelectedValue = CInt(da.GetValue(4))
-                cmbAccManager.SelectedValue = CInt(da.GetValue(5))
-                txtArchNo.Text = da.GetValue(6)
-                txtAdresa.Text = da.GetValue(7)
+                txtKluc.Text = datareader.GetValue(0)
+                txtImeKlient.Text = datareader.GetValue(1)
+                txtPrezime.Text = datareader.GetValue(2)
+                cmbFaza.SelectedValue = CInt(datareader.GetValue(3))
+                cmbTip.SelectedValue = CInt(datareader.GetValue(4))
+                cmbAccManager.SelectedValue = CInt(datareader.GetValue(5))
+                txtArchNo.Text = datareader.GetValue(6)
+                txtAdresa.Text = datareader.GetValue(7)
                 ' The value is read as text because this combo's SelectedValue is matched as a
                 ' string, not an Int32 like the other combos.
-                cmbMesto.SelectedValue = da.GetValue(8).ToString
-                txtTelefon.Text = da.GetValue(9)
-                txtTelefon1.Text = da.GetValue(10)
-                txtFax.Text = da.GetValue(11)
-                txtEmail.Text = da.GetValue(12)
-                txtWeb.Text = da.GetValue(13)
-                txtDirektor.Text = da.GetValue(14)
-                txtKontaktLice.Text = da.GetValue(15)
-                txtLiceTel.Text = da.GetValue(16)
-                txtEmailLice.Text = da.GetValue(17)
-                txtNaziv.Text = da.GetValue(18)
-                txtEDB.Text = da.GetValue(19)
-                txtRegBroj.Text = da.GetValue(20)
-                txtZiro1.Text = da.GetValue(21)
-                cmbBanka1.SelectedValue = CInt(da.GetValue(22))
-                txtZiro2.Text = da.GetValue(23)
-                cmbBanka2.SelectedValue = CInt(da.GetValue(24))
-                cmbOperator.SelectedValue = CInt(da.GetValue(25))
-                txtDataOperator.Value = CDate(da.GetValue(26))
-                txtLatinName.Text = da.GetValue(27)
-                txtLatinSurname.Text = da.GetValue(28)
-                txtdataVnes.Text = Format(da.GetValue(29), "dd-MM-yyyy")
-                cbPasiven.Checked = CBool(da.GetValue(30))
+                cmbMesto.SelectedValue = datareader.GetValue(8).ToString
+                txtTelefon.Text = datareader.GetValue(9)
+                txtTelefon1.Text = datareader.GetValue(10)
+                txtFax.Text = datareader.GetValue(11)
+                txtEmail.Text = datareader.GetValue(12)
+                txtWeb.Text = datareader.GetValue(13)
+                txtDirektor.Text = datareader.GetValue(14)
+                txtKontaktLice.Text = datareader.GetValue(15)
+                txtLiceTel.Text = datareader.GetValue(16)
+                txtEmailLice.Text = datareader.GetValue(17)
+                txtNaziv.Text = datareader.GetValue(18)
+                txtEDB.Text = datareader.GetValue(19)
+                txtRegBroj.Text = datareader.GetValue(20)
+                txtZiro1.Text = datareader.GetValue(21)
+                cmbBanka1.SelectedValue = CInt(datareader.GetValue(22))
+                txtZiro2.Text = datareader.GetValue(23)
+                cmbBanka2.SelectedValue = CInt(datareader.GetValue(24))
+                cmbOperator.SelectedValue = CInt(datareader.GetValue(25))
+                txtDataOperator.Value = CDate(datareader.GetValue(26))
+                txtLatinName.Text = datareader.GetValue(27)
+                txtLatinSurname.Text = datareader.GetValue(28)
+                txtdataVnes.Text = Format(datareader.GetValue(29), "dd-MM-yyyy")
+                cbPasiven.Checked = CBool(datareader.GetValue(30))
                 ' The account manager's name (column 32) is applied after SelectedValue so that it
                 ' is the text shown. Column 31 is read but never used.
-                cmbAccManager.Text = da.GetValue(32)
+                cmbAccManager.Text = datareader.GetValue(32)
 
             End While
         End If
@@ -114,7 +109,6 @@ Partial Public Class FrmKartoteka
 
         Dim Sql As String
         Dim con As New SqlConnection
-        Dim cmd As New SqlCommand
         con.ConnectionString = KonekcijaGlavna
 
         Sql = " INSERT INTO dKlienti " & _
@@ -127,10 +121,9 @@ Partial Public Class FrmKartoteka
          " @kliAdresa, @kliMesto, @kliTel1, @kliTel2, @kliFax, @kliEmail, @kliWeb, @kliDirektor, @kliKontakt, @kliKontaktMob, @kliKontaktEmail, " & _
          " @kliCelNaziv, @kliEdb, @kliRegBroj, @kliZiro1, @kliBanka1, @kliZiro2, @kliBanka2, " & _
          " @kliOperator, @kliOperatorData, @kliImeLatin, @kliPrezimeLatin, @kliDataVnes, @kliDataPromena, @kliPasiven, '')"
-        cmd.Connection = con
         con.Open()
 
-        cmd = New SqlCommand(Sql, con)
+        Dim cmd As New SqlCommand(Sql, con)
         cmd.Parameters.AddWithValue("@kliKluc", txtKluc.Text)
         cmd.Parameters.AddWithValue("@kliIme", txtImeKlient.Text)
         cmd.Parameters.AddWithValue("@kliPrezime", txtPrezime.Text)

@@ -85,14 +85,11 @@ Partial Public Class FrmKartoteka
     Private Sub MaxSifra()
         Dim Konekcija As New SqlConnection
         Dim datareader As SqlDataReader
-        Dim Komanda As New SqlCommand
         Dim RedenBroj As String
         Konekcija.ConnectionString = KonekcijaGlavna
         Dim Max As String = "SELECT Max(kliKluc) FROM dKlienti"
-        Komanda.CommandText = Max
-        Komanda.Connection = Konekcija
         Konekcija.Open()
-        Komanda = New SqlCommand(Max, Konekcija)
+        Dim Komanda As New SqlCommand(Max, Konekcija)
         ' Any failure in the read is swallowed, and txtKluc then keeps whatever text it already
         ' had.
         Try

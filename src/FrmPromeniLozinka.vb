@@ -6,16 +6,10 @@ Public Class frmPromeniLozinka
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim user As Object = KorisnikID
-        Dim pass As String = txtLozinka.Text
-
         Dim conCus As New SqlConnection
-        Dim com As New SqlCommand
-
 
         conCus.ConnectionString = KonekcijaGlavna
         conCus.Close()
-        com.Connection = conCus
 
         Dim command1 As New SqlCommand("Login", conCus)
         command1.CommandType = CommandType.StoredProcedure

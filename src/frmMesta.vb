@@ -192,35 +192,27 @@ Public Class frmMesta
     ''' fields. Callers must handle the exception thrown when there is no current row.
     ''' </summary>
     Private Sub PopolniPolinja()
-        Try
-
-        Catch ex As Exception
-
-        End Try
         Dim Kon As New SqlConnection
         Dim Sel As String
-        Dim Med As SqlDataReader
+        Dim datareader As SqlDataReader
         txtKluc.Text = gridBaza.CurrentRow.Cells(0).Value.ToString
-        Dim Com As New SqlCommand
         Kon.ConnectionString = KonekcijaGlavna
         Sel = "SELECT mesKluc, mesDrzava, mesOpis, mesRegion, mesPTT, mesPovikTel, drzOpis, regOpis from dMesto, dDrzava, dRegion where dMesto.mesDrzava = dDrzava.drzKluc and dMesto.mesRegion = dRegion.regKluc and mesKluc= @Kluc"
-        Com.CommandText = Sel
-        Com.Connection = Kon
         Kon.Open()
-        Dim Command = New SqlCommand(Sel, Kon)
-        Command.Parameters.AddWithValue("@Kluc", txtKluc.Text)
-        Med = Command.ExecuteReader
-        If Med.HasRows = True Then
-            While Med.Read
-                cmbDrzava.SelectedValue = CStr(Med.GetValue(1))
+        Dim Com As New SqlCommand(Sel, Kon)
+        Com.Parameters.AddWithValue("@Kluc", txtKluc.Text)
+        datareader = Com.ExecuteReader
+        If datareader.HasRows = True Then
+            While datareader.Read
+                cmbDrzava.SelectedValue = CStr(datareader.GetValue(1))
                 ' mesOpis, mesPTT and mesPovikTel must not be NULL here, because a DBNull value
                 ' does not convert to String.
-                txtOpis.Text = Med.GetValue(2)
-                cmbRegion.SelectedValue = CInt(Med.GetValue(3))
-                txtPtt.Text = Med.GetValue(4)
-                txtPovikTel.Text = Med.GetValue(5)
-                cmbDrzava.Text = Med.GetValue(6)
-                cmbRegion.Text = Med.GetValue(7)
+                txtOpis.Text = datareader.GetValue(2)
+                cmbRegion.SelectedValue = CInt(datareader.GetValue(3))
+                txtPtt.Text = datareader.GetValue(4)
+                txtPovikTel.Text = datareader.GetValue(5)
+                cmbDrzava.Text = datareader.GetValue(6)
+                cmbRegion.Text = datareader.GetValue(7)
             End While
         End If
         Kon.Close()
@@ -335,14 +327,12 @@ Public Class frmMesta
     ''' </summary>
     Private Function NovPodatok() As Boolean
         Dim Kon As New SqlConnection
-        Dim Com As New SqlCommand
+        Dim Com As SqlCommand
         Dim Query As String
         Kon.ConnectionString = KonekcijaGlavna
 
         Try
             Query = "INSERT INTO dMesto(mesKluc, mesDrzava, mesOpis, mesRegion, mesPTT, mesPovikTel) values (@Kluc, @Drzava, @Opis, @Region, @Ptt, @PovikTel)"
-            Com.CommandText = Query
-            Com.Connection = Kon
             Kon.Open()
             Com = New SqlCommand(Query, Kon)
             Com.Parameters.AddWithValue("@Kluc", txtKluc.Text)
@@ -361,7 +351,7 @@ Public Class frmMesta
             Kon.Close()
             MsgBox("Шифрата веќе постои во базата! Пробајте повторно.", MsgBoxStyle.OkOnly, "Грешка при извршување!")
         End Try
-
+        Return False
     End Function
     ''' <summary>
     ''' Key "0" is never updated. The key appears only in WHERE, so editing txtKluc targets another
@@ -519,26 +509,19 @@ Public Class frmMesta
     Private Sub MaxSifra()
         Try
             Dim Kon As New SqlConnection
-            Dim Com As New SqlCommand
             Dim Query As String
             Kon.ConnectionString = KonekcijaGlavna
-            Dim Sele As String
+            Dim MaxKluc As String
             Dim Max As SqlDataReader
             Query = "SELECT Max (mesKluc) FROM dMesto"
-            Com.CommandText = Query
-            Com.Connection = Kon
             Kon.Open()
-            Dim Command = New SqlCommand(Query, Kon)
-            Max = Command.ExecuteReader
+            Dim Com As New SqlCommand(Query, Kon)
+            Max = Com.ExecuteReader
             If Max.HasRows = True Then
                 While Max.Read
-                    Sele = CDbl(Max.GetValue(0))
-                    txtKluc.Text = Sele + 1
+                    MaxKluc = CDbl(Max.GetValue(0))
+                    txtKluc.Text = MaxKluc + 1
                 End While
-            Else
-                Try
-                Catch ex As Exception
-                End Try
             End If
             Kon.Close()
 

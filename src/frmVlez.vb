@@ -62,16 +62,10 @@ Public Class frmVlez
     End Sub
 
     Private Sub Vlez()
-        Dim KorID, KorLozinka As String
-        KorID = txtKorisnikID.Text
-        KorLozinka = txtKorisnikLozinka.Text
-
         Dim conLogin As New SqlConnection
-        Dim comLogin As New SqlCommand
         conLogin.ConnectionString = KonekcijaGlavna
 
         conLogin.Close()
-        comLogin.Connection = conLogin
 
         Dim inpCommand As New SqlCommand("Login", conLogin)
         inpCommand.CommandType = CommandType.StoredProcedure
@@ -85,15 +79,12 @@ Public Class frmVlez
             conLogin.Close()
 
             Dim konInfo As New SqlConnection
-            Dim comInfo As New SqlCommand
             Dim reaInfo As SqlDataReader
 
             konInfo.ConnectionString = KonekcijaGlavna
 
             Dim sqlInfo As String
             sqlInfo = "SELECT korKluc, korUser, korIme, korPrezime, korEmail, korLog, korTipKorisnik, korPrava FROM dKorisnici WHERE korUser = @korUser"
-            comInfo.CommandText = sqlInfo
-            comInfo.Connection = konInfo
             konInfo.Open()
 
             Dim cmd As New SqlCommand(sqlInfo, konInfo)
