@@ -4,8 +4,8 @@ Friend Class frmKlienti
     Dim NovVnes As Integer = 0
     Dim Otkazi As Integer = 0
 
-    Dim VrabOd As Integer
-    Dim VrabDo As Integer
+    Dim TipOd As Integer
+    Dim TipDo As Integer
     Dim FazaOd As Integer
     Dim FazaDo As Integer
 
@@ -91,16 +91,16 @@ Private Sub PodgotviBarajSpored()
 
         ' Index 0 covers both types, 1 to 2; indices 1 and 2 narrow the range to a single kliTip
         ' value.
-        VrabOd = 1
-        VrabDo = 2
+        TipOd = 1
+        TipDo = 2
     ElseIf cmbPregled.SelectedIndex = 1 Then
 
-        VrabOd = 1
-        VrabDo = 1
+        TipOd = 1
+        TipDo = 1
     ElseIf cmbPregled.SelectedIndex = 2 Then
 
-        VrabOd = 2
-        VrabDo = 2
+        TipOd = 2
+        TipDo = 2
     End If
 
         ' Index 0 covers every phase, 1 to 4; each other index selects that one phase.
@@ -193,7 +193,7 @@ Private Sub PodgotviBarajSpored()
         Dim objBindingSource As New BindingSource
         Dim strSQL As String
 
-        strSQL = Prikazi(cmbStatus.SelectedIndex, VrabOd, VrabDo, FazaOd, FazaDo, Podredi, PodrediSpored)
+        strSQL = Prikazi(cmbStatus.SelectedIndex, TipOd, TipDo, FazaOd, FazaDo, Podredi, PodrediSpored)
 
         Dim SQLAdapter As New SqlClient.SqlDataAdapter(strSQL, objConnection)
 
@@ -226,7 +226,7 @@ Private Sub PodgotviBarajSpored()
 
     End Sub
 
-    Private Sub Barajvraboteni()
+    Private Sub BarajKlienti()
 
         Call PodgotovkaZaBaraj()
         Call PodgotviBarajSpored()
@@ -256,9 +256,9 @@ Private Sub PodgotviBarajSpored()
         Dim objBindingSource As New BindingSource
         Dim strSQL As String
 
-        ' This call resolves to the Barajvraboteni function overload because of its arguments, not
+        ' This call resolves to the BarajKlienti function overload because of its arguments, not
         ' to this Sub.
-        strSQL = Barajvraboteni(cmbStatus.SelectedIndex, VrabOd, VrabDo, FazaOd, FazaDo, Podredi, PodrediSpored, txtBaraj.Text, Baraj)
+        strSQL = BarajKlienti(cmbStatus.SelectedIndex, TipOd, TipDo, FazaOd, FazaDo, Podredi, PodrediSpored, txtBaraj.Text, Baraj)
 
         Dim SQLAdapter As New SqlClient.SqlDataAdapter(strSQL, objConnection)
         ' The name must match the @BarajSto placeholder in the built SQL. Empty text becomes LIKE
@@ -312,7 +312,7 @@ Private Sub PodgotviBarajSpored()
     ''' Same query as Prikazi, with a prefix match on the chosen column. For example, "Пет" matches
     ''' "Петров".
     ''' </summary>
-    Private Function Barajvraboteni(ByVal KojStatus As Integer, ByVal KojOd As Integer, ByVal KojDo As Integer, ByVal ZaFazaOd As Integer, ByVal ZaFazaDo As Integer, ByVal KojPodredi As String, ByVal KojRedosled As String, ByVal BarajSto As String, ByVal BarajPo As String) As String
+    Private Function BarajKlienti(ByVal KojStatus As Integer, ByVal KojOd As Integer, ByVal KojDo As Integer, ByVal ZaFazaOd As Integer, ByVal ZaFazaDo As Integer, ByVal KojPodredi As String, ByVal KojRedosled As String, ByVal BarajSto As String, ByVal BarajPo As String) As String
 
         Dim _prik As String = ""
 
@@ -331,14 +331,14 @@ Private Sub PodgotviBarajSpored()
     End Sub
 
     Private Sub btnBaraj_Click(sender As Object, e As EventArgs) Handles btnBaraj.Click
-        Call Barajvraboteni()
+        Call BarajKlienti()
     End Sub
 
     ''' <summary>
     ''' Each keystroke runs a full query with the current filters and sort order.
     ''' </summary>
     Private Sub txtBaraj_TextChanged(sender As Object, e As EventArgs) Handles txtBaraj.TextChanged
-        Call Barajvraboteni()
+        Call BarajKlienti()
 
     End Sub
 
@@ -364,12 +364,6 @@ Private Sub PodgotviBarajSpored()
         With FrmKartoteka
             .MdiParent = frmGlavna
             .Show()
-            Try
-
-            Catch ex As Exception
-
-            End Try
-
         End With
 
     End Sub
