@@ -132,33 +132,33 @@ Partial Public Class FrmKartoteka
         ' the same first name differ only by their key.
         cmbAccManager.ValueMember = "manKluc"
         ' Layoutto на MultiColumnComboBox -от
-        Dim e2 As RadMultiColumnComboBoxElement
-        e2 = cmbAccManager.MultiColumnComboBoxElement
+        Dim comboElement As RadMultiColumnComboBoxElement
+        comboElement = cmbAccManager.MultiColumnComboBoxElement
         ' Ова буквално го сили Render-от да форматира како што треба
-        e2.EditorControl.MasterTemplate.AutoGenerateColumns = False
-        e2.DropDownSizingMode = SizingMode.UpDownAndRightBottom ' Ова е за изменливоста на листата
+        comboElement.EditorControl.MasterTemplate.AutoGenerateColumns = False
+        comboElement.DropDownSizingMode = SizingMode.UpDownAndRightBottom ' Ова е за изменливоста на листата
         ' The drop-down opens at least 323 by 200 and can then be resized from the bottom right.
-        e2.DropDownMinSize = New Size(323, 200)
+        comboElement.DropDownMinSize = New Size(323, 200)
         ' Each column binds by field name, so these names must match the columns returned into
         ' dsAccManager.
         Dim Kluc As New GridViewTextBoxColumn("manKluc")        ' Додадена колона
         Kluc.HeaderText = "Шифра"          ' заглавие на колоната
-        e2.Columns.Add(Kluc)                                      ' се додава колоната
+        comboElement.Columns.Add(Kluc)                            ' се додава колоната
         Dim Ime As New GridViewTextBoxColumn("manIme")          ' Додадена колона
         Ime.HeaderText = "Име"             ' Заглавие на колоната
         Ime.HeaderTextAlignment = ContentAlignment.MiddleLeft
         Ime.Width = 80
-        e2.Columns.Add(Ime)                                       ' се додава колоната
-        Dim Presime As New GridViewTextBoxColumn("manPrezime")  ' Додадена колона
-        Presime.HeaderText = "презиме"          ' заглавие на колоната
-        Presime.HeaderTextAlignment = ContentAlignment.MiddleLeft
-        Presime.Width = 80
-        e2.Columns.Add(Presime)                                   ' се додава колоната
+        comboElement.Columns.Add(Ime)                             ' се додава колоната
+        Dim Prezime As New GridViewTextBoxColumn("manPrezime")  ' Додадена колона
+        Prezime.HeaderText = "презиме"          ' заглавие на колоната
+        Prezime.HeaderTextAlignment = ContentAlignment.MiddleLeft
+        Prezime.Width = 80
+        comboElement.Columns.Add(Prezime)                         ' се додава колоната
         Dim Email2 As New GridViewTextBoxColumn("manEmail")    ' Додадена колона
         Email2.HeaderText = "Email"              ' заглавие на колоната
         Email2.HeaderTextAlignment = ContentAlignment.MiddleLeft
         Email2.Width = 80
-        e2.Columns.Add(Email2)                                    ' се додава колоната
+        comboElement.Columns.Add(Email2)                          ' се додава колоната
         cmbAccManager.MultiColumnComboBoxElement.AutoCompleteMode = AutoCompleteMode.SuggestAppend ' AutoComplete Mode
     End Sub
     '### Код за попланјенето  - Акциски менаџер Крај #####################
@@ -167,15 +167,15 @@ Partial Public Class FrmKartoteka
     ' Telerik и да филтрира преку Шифра, Име, Презиме
     Private Function MultiFilterAccManager(ByRef Int As Integer) As Integer
         cmbAccManager.AutoFilter = True
-        Dim f2 As New CompositeFilterDescriptor
+        Dim compFilter As New CompositeFilterDescriptor
         Dim BaranjeShifra As New FilterDescriptor("manKluc", FilterOperator.Contains, "")
         Dim BaranjeIme As New FilterDescriptor("manIme", FilterOperator.Contains, "")
         Dim BaranjePrezime As New FilterDescriptor("manPrezime", FilterOperator.Contains, "")
-        f2.FilterDescriptors.Add(BaranjeShifra)
-        f2.FilterDescriptors.Add(BaranjeIme)
-        f2.FilterDescriptors.Add(BaranjePrezime)
-        f2.LogicalOperator = FilterLogicalOperator.Or
-        cmbAccManager.EditorControl.FilterDescriptors.Add(f2)
+        compFilter.FilterDescriptors.Add(BaranjeShifra)
+        compFilter.FilterDescriptors.Add(BaranjeIme)
+        compFilter.FilterDescriptors.Add(BaranjePrezime)
+        compFilter.LogicalOperator = FilterLogicalOperator.Or
+        cmbAccManager.EditorControl.FilterDescriptors.Add(compFilter)
         Return Int
     End Function
     '### Филтер Aкциски менаџер Крај #######################################

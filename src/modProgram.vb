@@ -91,7 +91,7 @@ Module modProgram
         Dim mes As Integer = CasoviZaMesec
         Dim godina As Integer = CasoviZaGodina
         Dim VkupnoDenoviVoMesecot As Integer = 30
-        If mes = 1 Or mes = 3 Or mes = 5 Or mes = 7 Or mes = 8 Or mes = 8 Or mes = 10 Or mes = 12 Then
+        If mes = 1 Or mes = 3 Or mes = 5 Or mes = 7 Or mes = 8 Or mes = 10 Or mes = 12 Then
             VkupnoDenoviVoMesecot = 31
         End If
         If mes = 2 Then

@@ -125,7 +125,7 @@ Module modSifrarnici
         ' compared to text by LIKE.
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
         dsSql = New DataSet
-        dasqlAdapter.Fill(dsSql, "dTip")
+        dasqlAdapter.Fill(dsSql, "dOperatori")
         bndBinding.DataSource = dsSql.Tables(0)
         FrmPrikazSifrarnik.gridBaza.DataSource = Nothing
         FrmPrikazSifrarnik.gridBaza.DataSource = bndBinding
@@ -321,7 +321,7 @@ Module modSifrarnici
         Dim dasqlAdapter As New SqlDataAdapter(sSql, conSql)
         dasqlAdapter.SelectCommand.Parameters.AddWithValue("@Prebaraj", FrmPrikazSifrarnik.txtPrebaraj.Text)
         dsSql = New DataSet
-        dasqlAdapter.Fill(dsSql, "dRegion")
+        dasqlAdapter.Fill(dsSql, "dAccManager")
         bndBinding.DataSource = dsSql.Tables(0)
         FrmPrikazSifrarnik.gridBaza.DataSource = Nothing
         FrmPrikazSifrarnik.gridBaza.DataSource = bndBinding
